@@ -58,7 +58,7 @@ Public Class Form2
 
         ' Decodes with the same bit values that Button1_Click packs, so any change must be made in
         ' both places.
-        TUSBKPMC.TUSBK02PMC_Get_LimitStatus(DevId, 0, wStatus)
+        TUSBKPMC.TUSBK02PMC_Get_LimitStatus(DevId, Val(TabNum), wStatus)
         torstatus = wStatus
 
         '////////////////////////////////////////////////////////////

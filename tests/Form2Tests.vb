@@ -50,4 +50,15 @@ Public Class Form2Tests
         Assert.True(frm.IsDisposed)
     End Sub
 
+    <Fact>
+    Public Sub LoadShowsTheChannelItWasOpenedFor()
+        Assert.Equal(0S, TUSBKPMC.TUSBK02PMC_Set_Limitmode(Id, 0, 123))
+        Dim frm As Form2 = ShowForm(1, 1 + 4)
+        Assert.True(frm.CwNC1.Checked)
+        Assert.True(frm.CcwNO1.Checked)
+        Assert.True(frm.ExChgE1.Checked)
+        Assert.True(frm.CwDis1.Checked)
+        frm.Close()
+    End Sub
+
 End Class
