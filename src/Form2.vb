@@ -46,7 +46,7 @@ Public Class Form2
 
         ' Example: CW and CCW both N.C, both inputs on, both emergency stop, and all H.P options
         ' cleared gives 1+2+8+16+32+64 = 123.
-        TUSBKPMC.TUSBK02PMC_Set_Limitmode(DevId, Val(TabNum), limitset)
+        TUSBKPMC.TUSBK02PMC_Set_Limitmode(DevId, TabNum, limitset)
 
         Me.Close()
     End Sub
@@ -58,7 +58,7 @@ Public Class Form2
 
         ' Decodes with the same bit values that Button1_Click packs, so any change must be made in
         ' both places.
-        TUSBKPMC.TUSBK02PMC_Get_LimitStatus(DevId, Val(TabNum), wStatus)
+        TUSBKPMC.TUSBK02PMC_Get_LimitStatus(DevId, TabNum, wStatus)
         torstatus = wStatus
 
         '////////////////////////////////////////////////////////////
