@@ -53,18 +53,14 @@ Public Class Form2
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim wStatus As Short
-        Dim torstatus As Short
-        Dim tmp2 As Short
 
         ' Decodes with the same bit values that Button1_Click packs, so any change must be made in
         ' both places.
         TUSBKPMC.TUSBK02PMC_Get_LimitStatus(DevId, TabNum, wStatus)
-        torstatus = wStatus
 
         '////////////////////////////////////////////////////////////
         '//  H.P LS ストップモード
-        tmp2 = torstatus And 512
-        If tmp2 = 0 Then
+        If (wStatus And 512) = 0 Then
             HpSstop1.Checked = True
         Else
             HpEstop1.Checked = True
@@ -72,8 +68,7 @@ Public Class Form2
 
         '////////////////////////////////////////////////////////////
         '//  H.P LS 入力
-        tmp2 = torstatus And 256
-        If tmp2 = 0 Then
+        If (wStatus And 256) = 0 Then
             HpDis1.Checked = True
         Else
             HpEna1.Checked = True
@@ -81,8 +76,7 @@ Public Class Form2
 
         '////////////////////////////////////////////////////////////
         '//  H.P LS 接点タイプ
-        tmp2 = torstatus And 128
-        If tmp2 = 0 Then
+        If (wStatus And 128) = 0 Then
             HpNO1.Checked = True
         Else
             HpNC1.Checked = True
@@ -90,8 +84,7 @@ Public Class Form2
 
         '////////////////////////////////////////////////////////////
         '//  CCW LS ストップモード
-        tmp2 = torstatus And 64
-        If tmp2 = 0 Then
+        If (wStatus And 64) = 0 Then
             CcwSstop1.Checked = True
         Else
             CcwEstop1.Checked = True
@@ -99,8 +92,7 @@ Public Class Form2
 
         '////////////////////////////////////////////////////////////
         '//  CW LS ストップモード
-        tmp2 = torstatus And 32
-        If tmp2 = 0 Then
+        If (wStatus And 32) = 0 Then
             CwSstop1.Checked = True
         Else
             CwEstop1.Checked = True
@@ -108,8 +100,7 @@ Public Class Form2
 
         '////////////////////////////////////////////////////////////
         '//  CCW LS 入力
-        tmp2 = torstatus And 16
-        If tmp2 = 0 Then
+        If (wStatus And 16) = 0 Then
             CcwDis1.Checked = True
         Else
             CcwEna1.Checked = True
@@ -117,8 +108,7 @@ Public Class Form2
 
         '////////////////////////////////////////////////////////////
         '//  CW LS 入力
-        tmp2 = torstatus And 8
-        If tmp2 = 0 Then
+        If (wStatus And 8) = 0 Then
             CwDis1.Checked = True
         Else
             CwEna1.Checked = True
@@ -126,8 +116,7 @@ Public Class Form2
 
         '////////////////////////////////////////////////////////////
         '//  CW<->CCW 入力切替
-        tmp2 = torstatus And 4
-        If tmp2 = 0 Then
+        If (wStatus And 4) = 0 Then
             ExChgD1.Checked = True
         Else
             ExChgE1.Checked = True
@@ -135,8 +124,7 @@ Public Class Form2
 
         '////////////////////////////////////////////////////////////
         '//  CCW LS 接点タイプ
-        tmp2 = torstatus And 2
-        If tmp2 = 0 Then
+        If (wStatus And 2) = 0 Then
             CcwNO1.Checked = True
         Else
             CcwNC1.Checked = True
@@ -144,8 +132,7 @@ Public Class Form2
 
         '////////////////////////////////////////////////////////////
         '//  CW LS 接点タイプ
-        tmp2 = torstatus And 1
-        If tmp2 = 0 Then
+        If (wStatus And 1) = 0 Then
             CwNO1.Checked = True
         Else
             CwNC1.Checked = True
